@@ -19,7 +19,7 @@ Partial Public Class Form1
     ''' the second parses the cues. Any exception ends the import silently and keeps the rows added
     ''' so far.
     ''' </summary>
-    Private Sub ButtonItem26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonItem26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem26.Click
         Try
             Dim myA As Integer
             Dim myB As Integer : Dim myC As Integer
@@ -115,7 +115,7 @@ Partial Public Class Form1
     ''' "movie.avi.sub". Each cue is a number, then "start,000 --&gt; end,000", then the text, then
     ''' a blank line. Trim removes the leading space that Mid leaves on the end time.
     ''' </summary>
-    Private Sub ButtonItem27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonItem27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem27.Click
         Try
             Dim Savename As String
             Dim myd As Integer
@@ -163,7 +163,7 @@ Partial Public Class Form1
 #End Region
 
 #Region "ButtonItem27_MouseLeave"
-    Private Sub ButtonItem27_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonItem27_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem27.MouseLeave
         ToolStripStatusLabel1.Text = ""
 
     End Sub
@@ -174,22 +174,22 @@ Partial Public Class Form1
     Private Sub RibbonBar2_ItemClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RibbonBar2.ItemClick
     End Sub
 
-    Private Sub ButtonItem27_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub ButtonItem27_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ButtonItem27.MouseMove
         ToolStripStatusLabel1.Text = "ساخت فایل زیرنویس / Shortcut key : Ctrl+F"
 
     End Sub
 
-    Private Sub ButtonItem28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonItem28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem28.Click
         MsgBox("این قابلیت فعال نیست", MsgBoxStyle.Exclamation, "توجه کنید")
     End Sub
 
-    Private Sub TextBox4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBox4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox4.TextChanged
         ' Every change puts the caret back at the start.
         TextBox4.SelectionStart = 0
 
     End Sub
 
-    Private Sub ButtonItem17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonItem17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem17.Click
         MsgBox("این قابلیت فعال نیست", MsgBoxStyle.Exclamation, "توجه کنید")
 
     End Sub
@@ -198,42 +198,42 @@ Partial Public Class Form1
         MsgBox("HELP")
     End Sub
 
-    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
         MsgBox("این قابلیت فعال نیست", MsgBoxStyle.Exclamation, "توجه کنید")
 
     End Sub
 
 #Region "ButtonItem26_MouseLeave"
-    Private Sub ButtonItem26_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonItem26_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem26.MouseLeave
         ToolStripStatusLabel1.Text = ""
 
     End Sub
-    Private Sub ButtonItem26_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub ButtonItem26_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ButtonItem26.MouseMove
         ToolStripStatusLabel1.Text = "باز کردن فایل با فرمت اصلی زیرنویس / Shortcut key : Ctrl+U"
 
     End Sub
 
-    Private Sub ButtonItem28_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonItem28_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem28.MouseLeave
         ToolStripStatusLabel1.Text = ""
 
     End Sub
 
-    Private Sub ButtonItem28_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub ButtonItem28_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ButtonItem28.MouseMove
         ToolStripStatusLabel1.Text = "مترجم متون زیرنویس / Shortcut key : Ctrl+T"
     End Sub
 
 
 #End Region
 
-    Private Sub ComboBoxItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBoxItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxItem1.Click
 
     End Sub
 
 #Region "ComboBoxItem"
-    Private Sub ComboBoxItem1_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBoxItem1_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxItem1.MouseLeave
         ToolStripStatusLabel1.Text = ""
     End Sub
-    Private Sub ComboBoxItem1_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub ComboBoxItem1_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ComboBoxItem1.MouseMove
         ToolStripStatusLabel1.Text = "انتخاب زبان جهت ترجمه"
     End Sub
 #End Region
@@ -259,12 +259,12 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ButtonItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem4.Click
         MsgBox("این قابلیت فعال نیست", MsgBoxStyle.Exclamation, "توجه کنید")
 
     End Sub
 
-    Private Sub ButtonItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem3.Click
         MsgBox("این قابلیت فعال نیست", MsgBoxStyle.Exclamation, "توجه کنید")
 
     End Sub

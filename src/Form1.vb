@@ -313,7 +313,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Try
             ' Once playback reaches the segment end, it jumps back to the start, and the bar
             ' restarts for each pass.
@@ -336,7 +336,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' This stops the segment loop started by Button9 and shows Button9 again.
     ''' </summary>
-    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         Button9.Visible = True
         Timer1.Enabled = False
         ToolStripProgressBar1.Value = 0
@@ -371,34 +371,34 @@ Partial Public Class Form1
         ToolStripStatusLabel1.Text = "ذخیره پروژه ساخته شده / Shortcut key : Ctrl+S"
     End Sub
 
-    Private Sub Button11_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button11_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
         TextBox1.Text = ""
 
     End Sub
 
 
-    Private Sub ToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem4.Click
         Button3_Click(0, EventArgs.Empty)
     End Sub
 
-    Private Sub ToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem5.Click
         Button4_Click(0, EventArgs.Empty)
     End Sub
 
-    Private Sub UnderlineThisSubtitleToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UnderlineThisSubtitleToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UnderlineThisSubtitleToolStripMenuItem.Click
         Button5_Click(0, EventArgs.Empty)
     End Sub
 
 
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
         Clipboard.SetText(TextBox1.Text)
     End Sub
 
-    Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click
         TextBox1.Text = Clipboard.GetText
     End Sub
 
-    Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
         Dim result As Integer
         result = MsgBox("آیا میخواهید ردیف انتخاب شده را حذف نمایید؟", MsgBoxStyle.Exclamation + MsgBoxStyle.YesNo, "Attention")
         If result = 6 Then
@@ -407,7 +407,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
         Try
             AxWindowsMediaPlayer1.Ctlcontrols.pause()
             ' Playback is paused first, so the one-second step lands on a still frame.
@@ -416,7 +416,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
         Try
             AxWindowsMediaPlayer1.Ctlcontrols.pause()
             AxWindowsMediaPlayer1.Ctlcontrols.currentPosition = AxWindowsMediaPlayer1.Ctlcontrols.currentPosition - 1
@@ -424,15 +424,15 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub ButtonItem17_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonItem17_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem17.MouseLeave
         ToolStripStatusLabel1.Text = ""
     End Sub
 
-    Private Sub ButtonItem17_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub ButtonItem17_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ButtonItem17.MouseMove
         ToolStripStatusLabel1.Text = "فعالسازی دیکشنری انگلیسی به فارسی / Shortcut key : Ctrl+D"
     End Sub
 
-    Private Sub ButtonItem16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonItem16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem16.Click
         Try
             ' OpenFileDialog1 is shared with project loading, so the filter is set again on each
             ' use.
@@ -447,11 +447,11 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub ButtonItem16_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonItem16_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem16.MouseLeave
         ToolStripStatusLabel1.Text = ""
     End Sub
 
-    Private Sub ButtonItem16_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub ButtonItem16_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ButtonItem16.MouseMove
         ToolStripStatusLabel1.Text = "باز کردن فایل ویدیویی / Shortcut key : Ctrl+O"
     End Sub
 
