@@ -103,7 +103,16 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
+    Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick, DataGridView1.CellClick
+        Try
+            ' The clicked cue's text goes to TextBox1 for editing, and its "start-end" seconds
+            ' become the segment that Button9 repeats.
+            Dim part() As String = Split(DataGridView1.Item(3, e.RowIndex).Value, "-")
+            TextBox1.Text = DataGridView1.Item(4, e.RowIndex).Value
+            partload = part(0)
+            partend = part(1)
+        Catch ex As Exception
+        End Try
     End Sub
 
 #End Region

@@ -17,6 +17,18 @@ Partial Public Class Form1
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
     Friend WithEvents ComboBoxItem1 As DevComponents.DotNetBar.ComboBoxItem
 
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Try
+            ' A new cue at the end, numbered like imported rows, with the show time as "hh:mm:ss"
+            ' and its whole second in column 3, where Button2 adds the hide second.
+            Dim showtime As String = AxWindowsMediaPlayer1.Ctlcontrols.currentPositionString
+            If Len(showtime) = 5 Then showtime = "00:" & showtime
+            DataGridView1.Rows.Add(DataGridView1.Rows.Count + 1, showtime, "", Int(AxWindowsMediaPlayer1.Ctlcontrols.currentPosition))
+            Button1.Visible = False
+        Catch ex As Exception
+        End Try
+    End Sub
+
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Try
             ' The player gives "mm:ss" for positions under an hour, so the "00:" prefix keeps
