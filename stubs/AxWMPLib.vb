@@ -1,6 +1,6 @@
 ' Stand-in for Windows Media Player's ActiveX control, a host program that needs Windows and COM.
 ' It decodes no video: it keeps the URL and a position in seconds that moves on with the clock
-' while playing, and paints the file name and position as text.
+' while playing, and paints the open file's name as text.
 Namespace AxWMPLib
 
     Public Class AxWindowsMediaPlayer
@@ -46,7 +46,7 @@ Namespace AxWMPLib
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
             MyBase.OnPaint(e)
             If currentMedia IsNot Nothing Then
-                e.Graphics.DrawString(currentMedia.name & "  " & Ctlcontrols.currentPositionString, Font, Brushes.White, 4, 4)
+                e.Graphics.DrawString(currentMedia.name, Font, Brushes.White, 4, 4)
             End If
         End Sub
     End Class

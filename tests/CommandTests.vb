@@ -1,13 +1,7 @@
 ''' <summary>About and help (J16), features marked not active (J17), status-bar hints (J18) and
 ''' the registry helper (J19).</summary>
 Public Class CommandTests
-    Implements IDisposable
-
-    Private ReadOnly form As Form1 = ShownForm1()
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        form.Close()
-    End Sub
+    Inherits ShownForm1Test
 
     <Fact>
     Public Sub AboutAndHelpShowTheirMessages()

@@ -1,16 +1,10 @@
 ''' <summary>Stamping cues against the player (J5), editing a clicked cue (J6), repeating a
 ''' cue's segment (J9) and stepping the video (J10).</summary>
 Public Class CueTests
-    Implements IDisposable
-
-    Private ReadOnly form As Form1 = ShownForm1()
+    Inherits ShownForm1Test
 
     Public Sub New()
         form.AxWindowsMediaPlayer1.URL = "/videos/movie.avi"
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        form.Close()
     End Sub
 
     <Fact>

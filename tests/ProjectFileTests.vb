@@ -1,13 +1,12 @@
 ''' <summary>New project (J2), open video (J3), import subtitle (J4), save and load .hss (J13,
 ''' J14) and build .sub (J15), each from its ribbon command's Ctrl key.</summary>
 Public Class ProjectFileTests
-    Implements IDisposable
+    Inherits ShownForm1Test
 
-    Private ReadOnly form As Form1 = ShownForm1()
     Private ReadOnly folder As String = TempFolder()
 
-    Public Sub Dispose() Implements IDisposable.Dispose
-        form.Close()
+    Public Overrides Sub Dispose()
+        MyBase.Dispose()
         IO.Directory.Delete(folder, True)
     End Sub
 

@@ -1,13 +1,7 @@
 ''' <summary>Tags (J7), font, direction and input language (J8), clipboard (J11) and row delete
 ''' (J12).</summary>
 Public Class TextTests
-    Implements IDisposable
-
-    Private ReadOnly form As Form1 = ShownForm1()
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        form.Close()
-    End Sub
+    Inherits ShownForm1Test
 
     <Fact>
     Public Sub TagsGoAtTheStartAndASecondPressRemovesEveryCopy()

@@ -8,6 +8,7 @@ Imports System.Reflection
 ''' </summary>
 Friend Module Ui
 
+    ''' <summary>As the program shows it: Load has run.</summary>
     Friend Function ShownForm1() As Form1
         Dim form As New Form1
         form.Show()
@@ -90,3 +91,15 @@ Friend Module Ui
     End Function
 
 End Module
+
+''' <summary>A test class whose tests each get their own shown Form1, closed after.</summary>
+Public MustInherit Class ShownForm1Test
+    Implements IDisposable
+
+    Protected ReadOnly form As Form1 = ShownForm1()
+
+    Public Overridable Sub Dispose() Implements IDisposable.Dispose
+        form.Close()
+    End Sub
+
+End Class
