@@ -10,7 +10,6 @@ Namespace AxWMPLib
 
         Public Sub New()
             BackColor = Color.Black
-            ForeColor = Color.White
         End Sub
 
         Public ReadOnly Property Ctlcontrols As New PlayerControls
