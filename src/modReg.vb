@@ -42,14 +42,17 @@ Module modReg
 
   ''' <summary>
   ''' Opens a backslash path one level at a time, read-only: "Software\A\B" opens Software, then
-  ''' recurses on "A\B". A missing last level returns Nothing, and a missing middle level makes the
-  ''' next call throw.
+  ''' recurses on "A\B". A missing level returns Nothing. Each middle level is closed once the
+  ''' level below it is open.
   ''' </summary>
   Private Function fnGetSubKey(ByVal regKey As Microsoft.Win32.RegistryKey, _
                                  ByVal strKey As String) As Microsoft.Win32.RegistryKey
     If InStr(strKey, "\") > 0 Then
-      fnGetSubKey = regKey.OpenSubKey(Left(strKey, InStr(strKey, "\") - 1))
-      fnGetSubKey = fnGetSubKey(fnGetSubKey, Mid(strKey, InStr(strKey, "\") + 1))
+      Dim regLevel As Microsoft.Win32.RegistryKey = regKey.OpenSubKey(Left(strKey, InStr(strKey, "\") - 1))
+      If regLevel IsNot Nothing Then
+        fnGetSubKey = fnGetSubKey(regLevel, Mid(strKey, InStr(strKey, "\") + 1))
+        regLevel.Close()
+      End If
     Else
       fnGetSubKey = regKey.OpenSubKey(strKey)
     End If
@@ -98,8 +101,11 @@ Module modReg
         regKey = fnGetSubKey(Registry.LocalMachine, strKey)
     End Select
 
-    ' A missing value name returns Nothing.
-    fnGetRegKey = regKey.GetValue(strItem)
+    ' A missing key or value name returns Nothing.
+    If regKey IsNot Nothing Then
+      fnGetRegKey = regKey.GetValue(strItem)
+      regKey.Close()
+    End If
 
   End Function
 
@@ -119,6 +125,7 @@ Module modReg
 
     ' strVal is always stored as a string value.
     regKey.SetValue(strItem, strVal)
+    regKey.Close()
 
   End Function
 End Module

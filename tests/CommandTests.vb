@@ -52,6 +52,8 @@ Public Class CommandTests
             fnSaveRegKey(enRegRoot.HKEY_CURRENT_USER, root & "\Project\Recent", "Video", "/videos/movie.avi")
             Assert.Equal("/videos/movie.avi", fnGetRegKey(enRegRoot.HKEY_CURRENT_USER, root & "\Project\Recent", "Video"))
             Assert.Null(fnGetRegKey(enRegRoot.HKEY_CURRENT_USER, root & "\Project\Recent", "Missing"))
+            Assert.Null(fnGetRegKey(enRegRoot.HKEY_CURRENT_USER, root & "\Project\Missing", "Video"))
+            Assert.Null(fnGetRegKey(enRegRoot.HKEY_CURRENT_USER, root & "\Missing\Recent", "Video"))
         Finally
             Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree(root)
         End Try
