@@ -413,8 +413,8 @@ Partial Public Class Form1
     Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
         Dim result As Integer
         result = MsgBox("آیا میخواهید ردیف انتخاب شده را حذف نمایید؟", MsgBoxStyle.Exclamation + MsgBoxStyle.YesNo, "Attention")
-        If result = 6 Then
-            ' Only the current row is removed. With no current row the call has nothing to remove.
+        If result = 6 And DataGridView1.CurrentRow IsNot Nothing Then
+            ' Only the current row is removed. With no current row nothing is.
             DataGridView1.Rows.Remove(DataGridView1.CurrentRow)
         End If
     End Sub

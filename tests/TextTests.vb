@@ -61,6 +61,10 @@ Public Class TextTests
         Assert.Equal(2, form.DataGridView1.Rows.Count)
         Answering(Sub() form.ToolStripMenuItem3.PerformClick(), "Yes")
         Assert.Equal("second", form.DataGridView1.Rows.Cast(Of DataGridViewRow).Single().Cells(4).Value)
+        Answering(Sub() form.ToolStripMenuItem3.PerformClick(), "Yes")
+        ' The list is empty now, so there is no current row for Yes to remove.
+        Answering(Sub() form.ToolStripMenuItem3.PerformClick(), "Yes")
+        Assert.Equal(0, form.DataGridView1.Rows.Count)
     End Sub
 
 End Class
