@@ -334,7 +334,8 @@ Partial Public Class Form1
                 ToolStripProgressBar1.Value = 0
             End If
             ' The bar counts ten ticks per second of segment length before wrapping. A segment
-            ' from 12 to 15 gives 30 ticks.
+            ' from 12 to 15 gives 30 ticks, and its maximum follows the segment's length.
+            ToolStripProgressBar1.Maximum = (partend - partload) * 10 + 1
             If ToolStripProgressBar1.Value <= (partend - partload) * 10 Then
                 ToolStripProgressBar1.Value += 1
                 ToolStripStatusLabel1.Text = "Repeat time to show and hide subtilte : " & Int(CType(ToolStripProgressBar1.Value, Double) / ToolStripProgressBar1.Maximum * 100) & " % "
