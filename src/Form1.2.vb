@@ -140,7 +140,7 @@ Partial Public Class Form1
             myd = 1
             Savename = 0
             ' Only Yes writes the file; any other answer leaves the table and the disk untouched.
-            oko = MsgBox("آیا میخواهید این پروژه را به اتمام برسانید؟ ", MsgBoxStyle.Question + MsgBoxStyle.Critical + MsgBoxStyle.YesNo, "Complete Project")
+            oko = MsgBox("آیا میخواهید این پروژه را به اتمام برسانید؟ ", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Complete Project")
             If oko = MsgBoxResult.Yes Then
                 Savename = AxWindowsMediaPlayer1.URL & ".sub"
                 FileOpen(myd, Savename, OpenMode.Output)
