@@ -78,7 +78,8 @@ Partial Public Class Form1
                     ' TextBox3 collects the text lines of the current cue only.
                     TextBox3.Clear()
                 ElseIf Not IsNumeric(TextBox2.Text) Then
-                    If TextBox2.Text <> "" Then
+                    ' Text before the first cue, such as a byte-order mark, has no row and is skipped.
+                    If TextBox2.Text <> "" And i > 0 Then
                         If TextBox3.Text <> "" Then
                             TextBox3.SelectedText = vbCrLf & TextBox2.Text
                         Else

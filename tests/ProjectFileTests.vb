@@ -39,7 +39,7 @@ Public Class ProjectFileTests
         Dim subtitle As String = IO.Path.Combine(folder, "movie.srt")
         Dim video As String = IO.Path.Combine(folder, "movie.avi")
         IO.File.WriteAllText(subtitle, "1" & vbCrLf & "00:01:02,500 --> 00:01:05,000" & vbCrLf & "Hello" & vbCrLf & "there" & vbCrLf & vbCrLf &
-                             "2" & vbCrLf & "01:00:10,000 --> 01:00:12,000" & vbCrLf & "Bye" & vbCrLf)
+                             "2" & vbCrLf & "01:00:10,000 --> 01:00:12,000" & vbCrLf & "Bye" & vbCrLf, New Text.UTF8Encoding(True))
         IO.File.WriteAllText(video, "")
         Answering(Sub() Press(form, Keys.Control Or Keys.U), subtitle, "OK", video)
         Assert.Equal({({"1", "00:01:02", " 00:01:05", "62-65", "Hello" & vbCrLf & "there"}),
