@@ -30,10 +30,10 @@ Partial Public Class Form1
             Dim IE, Ip As Integer
             Dim i As Integer
             i = 0
+            OpenFileDialog1.Filter = "Subtitle Files|*.utf;*.idx;*.sub;*.srt;*.smi;*.rt;*.txt;*.ass;*.ssa;*.aqt;*.mpl;*.usf;*.sup"
+            If OpenFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
             DataGridView1.Rows.Clear()
             TextBox2.Text = ""
-            OpenFileDialog1.Filter = "Subtitle Files|*.utf;*.idx;*.sub;*.srt;*.smi;*.rt;*.txt;*.ass;*.ssa;*.aqt;*.mpl;*.usf;*.sup"
-            OpenFileDialog1.ShowDialog()
             ToolStripStatusLabel1.Text = "Import Subtitle , Please wait"
 
             ' Every line plus a line break goes into TextBox2, so Lines.Length counts the file's

@@ -128,7 +128,7 @@ Partial Public Class Form1
             ' The read-back loop steps once per file line, which is rows plus two. The extra 20
             ' keeps Value below Maximum.
             ToolStripProgressBar1.Maximum = DataGridView1.RowCount + 20
-            SaveFileDialog1.ShowDialog()
+            If SaveFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then ToolStripStatusLabel1.Text = "" : Exit Sub
             apath = SaveFileDialog1.FileName
             ' File number 1 is fixed here, while loading asks FreeFile. Reset later closes every
             ' file opened with FileOpen.
@@ -197,9 +197,9 @@ Partial Public Class Form1
             Dim bb As String
             DataGridView1.Rows.Clear()
             TextBox2.Text = ""
-            OpenFileDialog1.Filter = "Hush 4 Subtitle Studio Files|*.hss"
-            OpenFileDialog1.ShowDialog()
             ToolStripStatusLabel1.Text = "Load Project , Please wait"
+            OpenFileDialog1.Filter = "Hush 4 Subtitle Studio Files|*.hss"
+            If OpenFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
             ' This first pass only counts lines. The first line, still encoded, goes to the player
             ' and is replaced once decoded below.
             i = FreeFile()
@@ -450,8 +450,8 @@ Partial Public Class Form1
             ' OpenFileDialog1 is shared with project loading, so the filter is set again on each
             ' use.
             OpenFileDialog1.Filter = "All video files|*.avi;*.mpg;*.mpeg;*.dat;*.wmv;*.flv;*.3gp;*.mkv;*.mp4;*.mov|All files|*.*"
-            OpenFileDialog1.ShowDialog()
-            If OpenFileDialog1.FileName <> "" Then
+            ' On cancel, FileName still holds the last file chosen, such as an imported subtitle.
+            If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK And OpenFileDialog1.FileName <> "" Then
                 AxWindowsMediaPlayer1.URL = OpenFileDialog1.FileName
             End If
             ' Clearing the name stops the next dialog from opening with this video preselected.

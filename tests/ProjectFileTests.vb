@@ -48,6 +48,23 @@ Public Class ProjectFileTests
     End Sub
 
     <Fact>
+    Public Sub CancelledFileDialogsKeepTheTableAndTheVideoAndWriteNothing()
+        Dim video As String = IO.Path.Combine(folder, "movie.avi")
+        Dim subtitle As String = IO.Path.Combine(folder, "movie.srt")
+        IO.File.WriteAllText(subtitle, "1" & vbCrLf & "00:00:01,000 --> 00:00:02,000" & vbCrLf & "cue" & vbCrLf)
+        form.AxWindowsMediaPlayer1.URL = video
+        ' The video dialog after the import opens with the subtitle file chosen.
+        Answering(Sub() Press(form, Keys.Control Or Keys.U), subtitle, "OK", "Cancel")
+        For Each key As Keys In {Keys.U, Keys.L, Keys.S}
+            Answering(Sub() Press(form, Keys.Control Or key), "Cancel")
+        Next
+        Assert.Equal("cue", form.DataGridView1.Item(4, 0).Value)
+        Assert.Equal(video, form.AxWindowsMediaPlayer1.URL)
+        Assert.False(IO.File.Exists(form.SaveFileDialog1.FileName))
+        Assert.Equal("", form.ToolStripStatusLabel1.Text)
+    End Sub
+
+    <Fact>
     Public Sub SavedProjectIsEncodedAndLoadsBackWithItsVideo()
         Dim project As String = IO.Path.Combine(folder, "movie.hss")
         form.AxWindowsMediaPlayer1.URL = IO.Path.Combine(folder, "movie 2011.avi")
