@@ -16,8 +16,8 @@ Partial Public Class Form1
 #Region "باز کردن فایل زیرنویس"
     ''' <summary>
     ''' Two passes over the chosen file: the first only counts lines to size the progress bar, and
-    ''' the second parses the cues. Any exception ends the import silently and keeps the rows added
-    ''' so far.
+    ''' the second parses the cues. A cancelled dialog leaves the table as it was. Any exception ends
+    ''' the import with its message and keeps the rows added so far.
     ''' </summary>
     Private Sub ButtonItem26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem26.Click
         Try
@@ -101,6 +101,11 @@ Partial Public Class Form1
             ToolStripProgressBar1.Value = 0
             ToolStripStatusLabel1.Text = ""
         Catch ex As Exception
+            ' Reset closes the file that an error in the second pass leaves open.
+            Reset()
+            ToolStripProgressBar1.Value = 0
+            ToolStripStatusLabel1.Text = ""
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Import Subtitle")
         End Try
     End Sub
 
@@ -143,6 +148,8 @@ Partial Public Class Form1
             ' Only Yes writes the file; any other answer leaves the table and the disk untouched.
             oko = MsgBox("آیا میخواهید این پروژه را به اتمام برسانید؟ ", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Complete Project")
             If oko = MsgBoxResult.Yes Then
+                ' With no video open there is no folder to write beside.
+                If AxWindowsMediaPlayer1.URL = "" Then Throw New IO.FileNotFoundException("No video is open.")
                 Savename = AxWindowsMediaPlayer1.URL & ".sub"
                 FileOpen(myd, Savename, OpenMode.Output)
                 For G = 0 To DataGridView1.Rows.Count - 1
@@ -168,6 +175,9 @@ Partial Public Class Form1
                 AxWindowsMediaPlayer1.URL = b
             End If
         Catch ex As Exception
+            ' Reset closes the file that an error while writing leaves open.
+            Reset()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Complete Project")
         End Try
     End Sub
 #End Region

@@ -185,6 +185,11 @@ Partial Public Class Form1
             Reset()
             ToolStripStatusLabel1.Text = ""
         Catch ex As Exception
+            ' Reset closes the file that an error while writing leaves open.
+            Reset()
+            ToolStripProgressBar1.Value = 0
+            ToolStripStatusLabel1.Text = ""
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Save Project")
         End Try
     End Sub
 
@@ -195,11 +200,11 @@ Partial Public Class Form1
             Dim aa() As String
             Dim nasab As Integer
             Dim bb As String
+            OpenFileDialog1.Filter = "Hush 4 Subtitle Studio Files|*.hss"
+            If OpenFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
             DataGridView1.Rows.Clear()
             TextBox2.Text = ""
             ToolStripStatusLabel1.Text = "Load Project , Please wait"
-            OpenFileDialog1.Filter = "Hush 4 Subtitle Studio Files|*.hss"
-            If OpenFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
             ' This first pass only counts lines. The first line, still encoded, goes to the player
             ' and is replaced once decoded below.
             i = FreeFile()
@@ -267,6 +272,11 @@ Partial Public Class Form1
             ToolStripProgressBar1.Value = 0
             ToolStripStatusLabel1.Text = ""
         Catch ex As Exception
+            ' Reset closes the file that an error while reading leaves open.
+            Reset()
+            ToolStripProgressBar1.Value = 0
+            ToolStripStatusLabel1.Text = ""
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Load Project")
         End Try
     End Sub
 

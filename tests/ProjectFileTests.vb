@@ -65,6 +65,27 @@ Public Class ProjectFileTests
     End Sub
 
     <Fact>
+    Public Sub FileJobsThatFailSaySoAndClearTheStatus()
+        Dim subtitle As String = IO.Path.Combine(folder, "movie.srt")
+        Dim project As String = IO.Path.Combine(folder, "movie.hss")
+        IO.File.WriteAllText(subtitle, "1" & vbCrLf & "0:1:2,500 --> 00:01:05,000" & vbCrLf & "Hello" & vbCrLf)
+        ' A project cut short: its one row holds two fields before the trailer.
+        IO.File.WriteAllText(project, "movie.avi" & vbCrLf & "one;two;" & vbCrLf & "trailer" & vbCrLf)
+        Dim shown As New List(Of String)
+        shown.AddRange(Answering(Sub() Press(form, Keys.Control Or Keys.U), subtitle, "OK"))
+        shown.AddRange(Answering(Sub() Press(form, Keys.Control Or Keys.L), project, "OK"))
+        form.AxWindowsMediaPlayer1.close()
+        shown.AddRange(Answering(Sub() Press(form, Keys.Control Or Keys.S), "OK"))
+        shown.AddRange(Answering(Sub() Press(form, Keys.Control Or Keys.F), "Yes", "OK"))
+        form.AxWindowsMediaPlayer1.URL = IO.Path.Combine(folder, "missing", "movie.avi")
+        shown.AddRange(Answering(Sub() Press(form, Keys.Control Or Keys.F), "Yes", "OK"))
+        Assert.Equal({"Open", "Import Subtitle", "Open", "Load Project", "Save Project", "Complete Project", "Complete Project", "Complete Project", "Complete Project"},
+                     shown.Select(Function(s) s.Split("|"c)(0)))
+        Assert.Equal("", form.ToolStripStatusLabel1.Text)
+        Assert.Equal(0, form.ToolStripProgressBar1.Value)
+    End Sub
+
+    <Fact>
     Public Sub SavedProjectIsEncodedAndLoadsBackWithItsVideo()
         Dim project As String = IO.Path.Combine(folder, "movie.hss")
         form.AxWindowsMediaPlayer1.URL = IO.Path.Combine(folder, "movie 2011.avi")
