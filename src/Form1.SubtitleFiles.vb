@@ -1,12 +1,3 @@
-Imports System.Runtime.InteropServices
-Imports System.Drawing.BufferedGraphicsContext
-Imports System.Drawing.Imaging
-Imports System.Drawing.Drawing2D
-Imports System.Drawing
-Imports System.Runtime.InteropServices.ComTypes.FUNCDESC
-Imports System.Runtime.InteropServices.ComTypes.VARDESC
-Imports DevComponents.DotNetBar
-
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
