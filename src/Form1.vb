@@ -41,7 +41,7 @@ Partial Public Class Form1
             ' This adds "-" and the whole second, cut down with Int, to what column 3 already
             ' holds. With 12 already there and a position of 15.8, the cell becomes "12-15". The
             ' stamp always goes to the last grid row, not the selected one.
-            DataGridView1.Item(3, DataGridView1.Rows.Count - 1).Value = DataGridView1.Item(3, DataGridView1.Rows.Count - 1).Value & "-" & Int((AxWindowsMediaPlayer1.Ctlcontrols.currentPosition))
+            DataGridView1.Item(3, DataGridView1.Rows.Count - 1).Value = DataGridView1.Item(3, DataGridView1.Rows.Count - 1).Value & "-" & Int(AxWindowsMediaPlayer1.Ctlcontrols.currentPosition)
             Button1.Visible = True
         Catch ex As Exception
 
@@ -109,8 +109,7 @@ Partial Public Class Form1
     Private Sub ButtonItem14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem14.Click
         Dim result As Integer
         result = MsgBox("آیا میخواهید پروژه جدیدی را ایجاد نمایید؟", MsgBoxStyle.Exclamation + MsgBoxStyle.YesNo, "New Project")
-        ' 6 is the Yes result of MsgBox.
-        If result = 6 Then
+        If result = MsgBoxResult.Yes Then
             DataGridView1.Rows.Clear()
             AxWindowsMediaPlayer1.close()
         End If
@@ -348,7 +347,7 @@ Partial Public Class Form1
             ToolStripProgressBar1.Maximum = (partend - partload) * 10 + 1
             If ToolStripProgressBar1.Value <= (partend - partload) * 10 Then
                 ToolStripProgressBar1.Value += 1
-                ToolStripStatusLabel1.Text = "Repeat time to show and hide subtilte : " & Int(CType(ToolStripProgressBar1.Value, Double) / ToolStripProgressBar1.Maximum * 100) & " % "
+                ToolStripStatusLabel1.Text = "Repeat time to show and hide subtilte : " & Int(ToolStripProgressBar1.Value / ToolStripProgressBar1.Maximum * 100) & " % "
             Else
                 ToolStripProgressBar1.Value = 0
             End If
@@ -424,7 +423,7 @@ Partial Public Class Form1
     Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
         Dim result As Integer
         result = MsgBox("آیا میخواهید ردیف انتخاب شده را حذف نمایید؟", MsgBoxStyle.Exclamation + MsgBoxStyle.YesNo, "Attention")
-        If result = 6 And DataGridView1.CurrentRow IsNot Nothing Then
+        If result = MsgBoxResult.Yes And DataGridView1.CurrentRow IsNot Nothing Then
             ' Only the current row is removed. With no current row nothing is.
             DataGridView1.Rows.Remove(DataGridView1.CurrentRow)
         End If
