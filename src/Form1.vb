@@ -116,10 +116,10 @@ Partial Public Class Form1
     End Sub
     Private Sub ButtonItem18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem18.Click
         Try
-            Dim coun As Integer = 0, nasab As Integer = 0
-            Dim stt As String = 0
-            Dim i As Integer = 1
-            Dim apath As String = 0
+            Dim counter As Integer = 0, row As Integer = 0
+            Dim cellText As String
+            Dim fileNumber As Integer = 1
+            Dim projectPath As String
             SaveFileDialog1.DefaultExt = "hss"
             SaveFileDialog1.Filter = "Hush 4 Subtitle Studio Files|*.hss"
             ToolStripStatusLabel1.Text = "Save Project , Please wait"
@@ -128,38 +128,38 @@ Partial Public Class Form1
             ' keeps Value below Maximum.
             ToolStripProgressBar1.Maximum = DataGridView1.RowCount + 20
             If SaveFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then ToolStripStatusLabel1.Text = "" : Exit Sub
-            apath = SaveFileDialog1.FileName
+            projectPath = SaveFileDialog1.FileName
             ' File number 1 is fixed here, while loading asks FreeFile. Reset later closes every
             ' file opened with FileOpen.
-            FileOpen(i, apath, OpenMode.Output)
-            PrintLine(i, AxWindowsMediaPlayer1.URL)
-            For nasab = 0 To DataGridView1.Rows.Count - 1
-                For coun = 0 To 4
-                    stt = DataGridView1.Item(coun, nasab).Value & ";"
+            FileOpen(fileNumber, projectPath, OpenMode.Output)
+            PrintLine(fileNumber, AxWindowsMediaPlayer1.URL)
+            For row = 0 To DataGridView1.Rows.Count - 1
+                For counter = 0 To 4
+                    cellText = DataGridView1.Item(counter, row).Value & ";"
                     ' Line breaks inside a cell are swapped for a marker, so each row stays on one
                     ' physical line. Loading turns the marker back into vbCrLf.
-                    stt = Replace(stt, vbCrLf, "&^,'")
-                    Print(i, stt)
+                    cellText = Replace(cellText, vbCrLf, "&^,'")
+                    Print(fileNumber, cellText)
                 Next
-                PrintLine(i, "")
+                PrintLine(fileNumber, "")
             Next
-            PrintLine(i, "This file create by Hush 4 Subtitle Studio Version 2011 * date & Time : " & Date.Today & " " & TimeOfDay)
-            FileClose(i)
+            PrintLine(fileNumber, "This file create by Hush 4 Subtitle Studio Version 2011 * date & Time : " & Date.Today & " " & TimeOfDay)
+            FileClose(fileNumber)
             Reset()
             TextBox2.Text = ""
             ' The file is read back into TextBox2 so the whole text, URL and trailer included, can
             ' be encoded and written again.
-            FileOpen(i, apath, OpenMode.Input)
-            Do While Not EOF(i)
-                TextBox2.SelectedText = LineInput(i)
+            FileOpen(fileNumber, projectPath, OpenMode.Input)
+            Do While Not EOF(fileNumber)
+                TextBox2.SelectedText = LineInput(fileNumber)
                 TextBox2.SelectedText = vbCrLf
                 Application.DoEvents()
                 ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
                 ToolStripStatusLabel1.Text = "Save Percent : " & FormatNumber((ToolStripProgressBar1.Value / ToolStripProgressBar1.Maximum) * 100, 2) & " % "
             Loop
-            FileClose(i)
+            FileClose(fileNumber)
             ' The body only pumps messages and resets the status and bar, twice over.
-            For coun = 0 To 1
+            For counter = 0 To 1
                 Application.DoEvents()
                 ToolStripStatusLabel1.Text = "Encode file , Please wait"
                 ToolStripProgressBar1.Value = 0
@@ -178,9 +178,9 @@ Partial Public Class Form1
             TextBox2.Text = Replace(TextBox2.Text, "0", "_/^")
             ' Output mode truncates, so the plain file is replaced by the encoded text. Print adds
             ' no newline, and the text already ends with vbCrLf.
-            FileOpen(i, apath, OpenMode.Output)
-            Print(i, TextBox2.Text)
-            FileClose(i)
+            FileOpen(fileNumber, projectPath, OpenMode.Output)
+            Print(fileNumber, TextBox2.Text)
+            FileClose(fileNumber)
             Reset()
             ToolStripStatusLabel1.Text = ""
         Catch ex As Exception
@@ -195,10 +195,10 @@ Partial Public Class Form1
     Private Sub ButtonItem15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem15.Click
         Try
             Dim i As Integer
-            Dim coun As Integer = 0
-            Dim aa() As String
-            Dim nasab As Integer
-            Dim bb As String
+            Dim field As Integer = 0
+            Dim fields() As String
+            Dim row As Integer
+            Dim url As String
             OpenFileDialog1.Filter = "Hush 4 Subtitle Studio Files|*.hss"
             If OpenFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
             DataGridView1.Rows.Clear()
@@ -216,58 +216,56 @@ Partial Public Class Form1
             ' The lines after the URL are N rows, the trailer, and one empty entry after the final
             ' vbCrLf, so N + 2 in all. Taking 3 gives the last row index. With 10 rows: 12 - 3 =
             ' 9, so rows 0 to 9.
-            nasab = TextBox2.Lines.Length - 3
+            row = TextBox2.Lines.Length - 3
             FileClose(i)
-            ToolStripProgressBar1.Maximum = nasab + 3
+            ToolStripProgressBar1.Maximum = row + 3
             TextBox2.Text = ""
             FileOpen(i, OpenFileDialog1.FileName, OpenMode.Input)
-            bb = LineInput(i)
-            bb = Replace(bb, "!`", "1")
-            bb = Replace(bb, "/@", "2")
-            bb = Replace(bb, "~.~", "3")
-            bb = Replace(bb, ".#^", "4")
-            bb = Replace(bb, "%o`", "5")
-            bb = Replace(bb, ".)*", "6")
-            bb = Replace(bb, "/?.", "7")
-            bb = Replace(bb, "$&.", "8")
-            bb = Replace(bb, "~_(", "9")
-            bb = Replace(bb, "_/^", "0")
-            AxWindowsMediaPlayer1.URL = bb
+            url = LineInput(i)
+            url = Replace(url, "!`", "1")
+            url = Replace(url, "/@", "2")
+            url = Replace(url, "~.~", "3")
+            url = Replace(url, ".#^", "4")
+            url = Replace(url, "%o`", "5")
+            url = Replace(url, ".)*", "6")
+            url = Replace(url, "/?.", "7")
+            url = Replace(url, "$&.", "8")
+            url = Replace(url, "~_(", "9")
+            url = Replace(url, "_/^", "0")
+            AxWindowsMediaPlayer1.URL = url
             ' Lines are joined with no separator. Each row ends with ";", so Split still yields
             ' five fields per row in order, and the trailer is left past the last field read.
             While Not EOF(i)
                 TextBox2.SelectedText = LineInput(i)
             End While
             FileClose(i)
-            ReDim aa(0)
-            coun = 0
-            aa = Split(TextBox2.Text, ";", , CompareMethod.Text)
-            ' The upper bound is evaluated once, before the loop starts, so reusing nasab as the
+            fields = Split(TextBox2.Text, ";", , CompareMethod.Text)
+            ' The upper bound is evaluated once, before the loop starts, so reusing row as the
             ' counter still runs N times.
-            For nasab = 0 To nasab
+            For row = 0 To row
                 DataGridView1.Rows.Add()
                 For i = 0 To 4
                     '!`,/@,~.~,.#^,%o`,.)*,/?.,$&.,~_(,_/^
-                    aa(coun) = Replace(aa(coun), "!`", "1")
-                    aa(coun) = Replace(aa(coun), "/@", "2")
-                    aa(coun) = Replace(aa(coun), "~.~", "3")
-                    aa(coun) = Replace(aa(coun), ".#^", "4")
-                    aa(coun) = Replace(aa(coun), "%o`", "5")
-                    aa(coun) = Replace(aa(coun), ".)*", "6")
-                    aa(coun) = Replace(aa(coun), "/?.", "7")
-                    aa(coun) = Replace(aa(coun), "$&.", "8")
-                    aa(coun) = Replace(aa(coun), "~_(", "9")
-                    aa(coun) = Replace(aa(coun), "_/^", "0")
+                    fields(field) = Replace(fields(field), "!`", "1")
+                    fields(field) = Replace(fields(field), "/@", "2")
+                    fields(field) = Replace(fields(field), "~.~", "3")
+                    fields(field) = Replace(fields(field), ".#^", "4")
+                    fields(field) = Replace(fields(field), "%o`", "5")
+                    fields(field) = Replace(fields(field), ".)*", "6")
+                    fields(field) = Replace(fields(field), "/?.", "7")
+                    fields(field) = Replace(fields(field), "$&.", "8")
+                    fields(field) = Replace(fields(field), "~_(", "9")
+                    fields(field) = Replace(fields(field), "_/^", "0")
                     ' The line-break marker is restored after the digits.
-                    aa(coun) = Replace(aa(coun), "&^,'", vbCrLf)
-                    DataGridView1.Item(i, nasab).Value = aa(coun)
-                    ' coun runs across rows: row r, column c reads field r * 5 + c.
-                    coun = coun + 1
+                    fields(field) = Replace(fields(field), "&^,'", vbCrLf)
+                    DataGridView1.Item(i, row).Value = fields(field)
+                    ' field runs across rows: row r, column c reads field r * 5 + c.
+                    field = field + 1
                 Next
                 Application.DoEvents()
                 ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
                 ToolStripStatusLabel1.Text = "Import Percent : " & FormatNumber((ToolStripProgressBar1.Value / ToolStripProgressBar1.Maximum) * 100, 2) & " % "
-            Next nasab
+            Next row
             ToolStripProgressBar1.Value = 0
             ToolStripStatusLabel1.Text = ""
         Catch ex As Exception
