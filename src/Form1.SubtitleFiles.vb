@@ -12,13 +12,13 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub ButtonItem26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem26.Click
         Try
-            Dim myA As Integer
-            Dim myB As Integer : Dim myC As Integer
-            Dim myD As Integer
-            Dim myg As Integer
-            Dim myh As Integer : Dim myi As Integer
-            Dim myj As Integer : Dim myk As Integer
-            Dim IE, Ip As Integer
+            Dim fileNumber As Integer
+            Dim showSeconds As Integer : Dim showMinutes As Integer
+            Dim showHours As Integer
+            Dim showTotal As Integer
+            Dim hideSeconds As Integer : Dim hideMinutes As Integer
+            Dim hideHours As Integer : Dim hideTotal As Integer
+            Dim cueRow, lineCount As Integer
             Dim i As Integer
             i = 0
             OpenFileDialog1.Filter = "Subtitle Files|*.utf;*.idx;*.sub;*.srt;*.smi;*.rt;*.txt;*.ass;*.ssa;*.aqt;*.mpl;*.usf;*.sup"
@@ -29,21 +29,21 @@ Partial Public Class Form1
 
             ' Every line plus a line break goes into TextBox2, so Lines.Length counts the file's
             ' lines plus one empty line after the last break.
-            myA = FreeFile()
-            FileOpen(myA, OpenFileDialog1.FileName, OpenMode.Input)
-            Do While Not EOF(myA)
-                TextBox2.SelectedText = LineInput(myA)
+            fileNumber = FreeFile()
+            FileOpen(fileNumber, OpenFileDialog1.FileName, OpenMode.Input)
+            Do While Not EOF(fileNumber)
+                TextBox2.SelectedText = LineInput(fileNumber)
                 TextBox2.SelectedText = vbCrLf
             Loop
-            Ip = TextBox2.Lines.Length
-            FileClose(myA)
+            lineCount = TextBox2.Lines.Length
+            FileClose(fileNumber)
 
             ' The second pass adds one per line, so the margin of five keeps Value below Maximum.
-            ToolStripProgressBar1.Maximum = Ip + 5
+            ToolStripProgressBar1.Maximum = lineCount + 5
             TextBox2.Text = ""
-            FileOpen(myA, OpenFileDialog1.FileName, OpenMode.Input)
-            Do While Not EOF(myA)
-                TextBox2.Text = LineInput(myA)
+            FileOpen(fileNumber, OpenFileDialog1.FileName, OpenMode.Input)
+            Do While Not EOF(fileNumber)
+                TextBox2.Text = LineInput(fileNumber)
                 ' Fixed positions assume the layout "hh:mm:ss,mmm --> hh:mm:ss,mmm". For
                 ' "00:01:02,500 --> 00:01:05,000", Left gives "00:01:02" and Mid(17, 9) gives "
                 ' 00:01:05" with a leading space. Milliseconds are dropped.
@@ -54,17 +54,17 @@ Partial Public Class Form1
                     DataGridView1(2, i).Value = Mid(TextBox2.Text, 17, 9)
                     ' Each time text is read as a date to get whole seconds. For example,
                     ' "00:01:02" gives 2 + 60 + 0 = 62, so column 3 becomes "62-65".
-                    myB = Second(DataGridView1(1, i).Value)
-                    myC = Minute(DataGridView1(1, i).Value) * 60
-                    myD = Hour(DataGridView1(1, i).Value) * 3600
-                    myg = myB + myC + myD
+                    showSeconds = Second(DataGridView1(1, i).Value)
+                    showMinutes = Minute(DataGridView1(1, i).Value) * 60
+                    showHours = Hour(DataGridView1(1, i).Value) * 3600
+                    showTotal = showSeconds + showMinutes + showHours
 
-                    myh = Second(DataGridView1(2, i).Value)
-                    myi = Minute(DataGridView1(2, i).Value) * 60
-                    myj = Hour(DataGridView1(2, i).Value) * 3600
-                    myk = myh + myi + myj
-                    DataGridView1(3, i).Value = myg & "-" & myk
-                    IE = i
+                    hideSeconds = Second(DataGridView1(2, i).Value)
+                    hideMinutes = Minute(DataGridView1(2, i).Value) * 60
+                    hideHours = Hour(DataGridView1(2, i).Value) * 3600
+                    hideTotal = hideSeconds + hideMinutes + hideHours
+                    DataGridView1(3, i).Value = showTotal & "-" & hideTotal
+                    cueRow = i
                     i = i + 1
                     ' TextBox3 collects the text lines of the current cue only.
                     TextBox3.Clear()
@@ -76,7 +76,7 @@ Partial Public Class Form1
                         Else
                             TextBox3.SelectedText = TextBox2.Text
                         End If
-                        DataGridView1(4, IE).Value = TextBox3.Text
+                        DataGridView1(4, cueRow).Value = TextBox3.Text
                     End If
                 End If
                 ' Keeps the form repainting and the progress bar moving while a long file is read.
@@ -84,7 +84,7 @@ Partial Public Class Form1
                 ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
                 ToolStripStatusLabel1.Text = "Import Percent : " & FormatNumber((ToolStripProgressBar1.Value / ToolStripProgressBar1.Maximum * 100), 2) & " % "
             Loop
-            FileClose(myA)
+            FileClose(fileNumber)
             OpenFileDialog1.FileName = OpenFileDialog1.FileName
             MsgBox("لطفا فایل مرتبط با زیرنویس بارگذاری شده را انتخاب نمایید", MsgBoxStyle.Information, "Attention")
             ' After every import, the code calls ButtonItem16_Click with a zero sender.
@@ -124,46 +124,41 @@ Partial Public Class Form1
     Private Sub ButtonItem27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem27.Click
         Try
             Dim Savename As String
-            Dim myd As Integer
-            Dim speed As String
-            Dim n As Integer
-            Dim G As Integer
-            Dim b As String
-            Dim oko As Integer
+            Dim fileNumber As Integer
+            Dim column As Integer
+            Dim row As Integer
+            Dim url As String
+            Dim result As Integer
 
-            n = 0
-            G = 0
-            speed = 0
-            myd = 1
-            Savename = 0
+            fileNumber = 1
             ' Only Yes writes the file; any other answer leaves the table and the disk untouched.
-            oko = MsgBox("آیا میخواهید این پروژه را به اتمام برسانید؟ ", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Complete Project")
-            If oko = MsgBoxResult.Yes Then
+            result = MsgBox("آیا میخواهید این پروژه را به اتمام برسانید؟ ", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Complete Project")
+            If result = MsgBoxResult.Yes Then
                 ' With no video open there is no folder to write beside.
                 If AxWindowsMediaPlayer1.URL = "" Then Throw New IO.FileNotFoundException("No video is open.")
                 Savename = AxWindowsMediaPlayer1.URL & ".sub"
-                FileOpen(myd, Savename, OpenMode.Output)
-                For G = 0 To DataGridView1.Rows.Count - 1
-                    n = 0
-                    PrintLine(myd, Trim(DataGridView1(n, G).Value))
-                    n = n + 1
-                    Print(myd, Trim(DataGridView1(n, G).Value) & ",000 --> ")
-                    n = n + 1
-                    Print(myd, Trim(DataGridView1(n, G).Value) & ",000")
-                    PrintLine(myd, "")
+                FileOpen(fileNumber, Savename, OpenMode.Output)
+                For row = 0 To DataGridView1.Rows.Count - 1
+                    column = 0
+                    PrintLine(fileNumber, Trim(DataGridView1(column, row).Value))
+                    column = column + 1
+                    Print(fileNumber, Trim(DataGridView1(column, row).Value) & ",000 --> ")
+                    column = column + 1
+                    Print(fileNumber, Trim(DataGridView1(column, row).Value) & ",000")
+                    PrintLine(fileNumber, "")
                     ' Skips column 3, so the seconds range is never written.
-                    n = n + 2
-                    PrintLine(myd, DataGridView1(n, G).Value)
-                    PrintLine(myd, "")
+                    column = column + 2
+                    PrintLine(fileNumber, DataGridView1(column, row).Value)
+                    PrintLine(fileNumber, "")
                 Next
-                FileClose(myd)
+                FileClose(fileNumber)
                 ' Reset closes every file opened with FileOpen.
                 Reset()
                 ' The URL is kept before close so the same video can be reassigned and replayed.
-                b = AxWindowsMediaPlayer1.URL
+                url = AxWindowsMediaPlayer1.URL
                 MsgBox("پروژه تکمیل و فایل نوشتاری در مسیر فایل تصویری ساخته شده , اینک میتوانید فایل خود را همراه با زیر نویس مشاهده نمایید", MsgBoxStyle.Information, "Complete")
                 AxWindowsMediaPlayer1.close()
-                AxWindowsMediaPlayer1.URL = b
+                AxWindowsMediaPlayer1.URL = url
             End If
         Catch ex As Exception
             ' Reset closes the file that an error while writing leaves open.
