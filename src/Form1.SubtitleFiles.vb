@@ -106,7 +106,7 @@ Partial Public Class Form1
             ' become the segment that Button9 repeats.
             Dim part() As String = Split(DataGridView1.Item(3, e.RowIndex).Value, "-")
             TextBox1.Text = DataGridView1.Item(4, e.RowIndex).Value
-            partload = part(0)
+            partstart = part(0)
             partend = part(1)
         Catch ex As Exception
         End Try

@@ -1,6 +1,6 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
-    Dim partload As String
+    Dim partstart As String
     Dim partend As String
     Friend WithEvents ToolStripProgressBar1 As System.Windows.Forms.ToolStripProgressBar
     Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
@@ -315,13 +315,13 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button9_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
-        ' The loop needs both the start and end of the segment, partload and partend, in seconds.
+        ' The loop needs both the start and end of the segment, partstart and partend, in seconds.
         ' They are strings and convert implicitly when compared or assigned to positions.
-        If partload <> "" And partend <> "" Then
+        If partstart <> "" And partend <> "" Then
             Button9.Visible = False
             Timer1.Enabled = True
             ToolStripProgressBar1.Value = 0
-            AxWindowsMediaPlayer1.Ctlcontrols.currentPosition = partload
+            AxWindowsMediaPlayer1.Ctlcontrols.currentPosition = partstart
         Else
             MsgBox("Please select time show/hide from list", MsgBoxStyle.Information, "Attention")
         End If
@@ -337,13 +337,13 @@ Partial Public Class Form1
             ' Once playback reaches the segment end, it jumps back to the start, and the bar
             ' restarts for each pass.
             If partend <= AxWindowsMediaPlayer1.Ctlcontrols.currentPosition Then
-                AxWindowsMediaPlayer1.Ctlcontrols.currentPosition = partload
+                AxWindowsMediaPlayer1.Ctlcontrols.currentPosition = partstart
                 ToolStripProgressBar1.Value = 0
             End If
             ' The bar counts ten ticks per second of segment length before wrapping. A segment
             ' from 12 to 15 gives 30 ticks, and its maximum follows the segment's length.
-            ToolStripProgressBar1.Maximum = (partend - partload) * 10 + 1
-            If ToolStripProgressBar1.Value <= (partend - partload) * 10 Then
+            ToolStripProgressBar1.Maximum = (partend - partstart) * 10 + 1
+            If ToolStripProgressBar1.Value <= (partend - partstart) * 10 Then
                 ToolStripProgressBar1.Value += 1
                 ToolStripStatusLabel1.Text = "Repeat time to show and hide subtilte : " & Int(ToolStripProgressBar1.Value / ToolStripProgressBar1.Maximum * 100) & " % "
             Else
