@@ -85,7 +85,6 @@ Partial Public Class Form1
                 ToolStripStatusLabel1.Text = "Import Percent : " & FormatNumber((ToolStripProgressBar1.Value / ToolStripProgressBar1.Maximum * 100), 2) & " % "
             Loop
             FileClose(fileNumber)
-            OpenFileDialog1.FileName = OpenFileDialog1.FileName
             MsgBox("لطفا فایل مرتبط با زیرنویس بارگذاری شده را انتخاب نمایید", MsgBoxStyle.Information, "Attention")
             ' After every import, the code calls ButtonItem16_Click with a zero sender.
             ButtonItem16_Click(0, EventArgs.Empty)
