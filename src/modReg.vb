@@ -77,7 +77,6 @@ Module modReg
                                 InStr(strKey, "\") + 1))
       End If
     Else
-      fnGetAddSubKey = regKey.OpenSubKey(strKey)
       bolAns = fnSubKeyExist(regKey, strKey)
       If bolAns Then
         fnGetAddSubKey = regKey.OpenSubKey(strKey, True)
